@@ -39,9 +39,9 @@ Friend Class FormConfigura
 
         CheckBoxNessunFeedback.Checked = My.Settings.DisabilitaFeedback
         CheckBoxSuoniAttivi.Visible = Not My.Settings.DisabilitaFeedback
-        HScrollBarSuoni.Visible = Not My.Settings.DisabilitaFeedback
-        ButtonSuonoNo.Visible = Not My.Settings.DisabilitaFeedback
-        ButtonSuonoSi.Visible = Not My.Settings.DisabilitaFeedback
+        HScrollBarSuoni.Visible = My.Settings.SuoniRinforzo And Not My.Settings.DisabilitaFeedback
+        ButtonSuonoNo.Visible = My.Settings.SuoniRinforzo And Not My.Settings.DisabilitaFeedback
+        ButtonSuonoSi.Visible = My.Settings.SuoniRinforzo And Not My.Settings.DisabilitaFeedback
         ImgNo.Visible = Not My.Settings.DisabilitaFeedback
         ImgSi.Visible = Not My.Settings.DisabilitaFeedback
         HScrollBarImmaginiRinforzo.Visible = Not My.Settings.DisabilitaFeedback

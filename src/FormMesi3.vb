@@ -367,26 +367,6 @@ Friend Class FormMesi3
         Windows.Forms.Cursor.Current = GCursorLabel.gCursor
     End Sub
 
-    Private Sub _Label2_7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Label2_7.Click
-        Me.Cliccato(7)
-    End Sub
-
-    Private Sub _Label2_8_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Label2_8.Click
-        Me.Cliccato(8)
-    End Sub
-
-    Private Sub _Label2_9_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Label2_9.Click
-        Me.Cliccato(9)
-    End Sub
-
-    Private Sub _Label2_10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Label2_10.Click
-        Me.Cliccato(10)
-    End Sub
-
-    Private Sub _Label2_11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles _Label2_11.Click
-        Me.Cliccato(11)
-    End Sub
-
 
     Private Sub Panel1_DragOver(ByVal sender As Object, ByVal e As DragEventArgs) Handles Panel1.DragOver, Panel10.DragOver, Panel11.DragOver, Panel12.DragOver, Panel2.DragOver, Panel3.DragOver, Panel4.DragOver, Panel5.DragOver, Panel6.DragOver, Panel7.DragOver, Panel8.DragOver, Panel9.DragOver
         e.Effect = DragDropEffects.Copy
