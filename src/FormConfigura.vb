@@ -11,6 +11,12 @@ Friend Class FormConfigura
         Close()
     End Sub
 
+    Private Sub FormConfigura_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' Releases the reinforcement pictures and the files they hold open.
+        ImgSi.Image.Dispose()
+        ImgNo.Image.Dispose()
+    End Sub
+
     Private Sub FormConfigura_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ImpostaControlli()
         ' The checkbox sits on TabPage4, whose background is ColoreSfondo, so its text colour is
@@ -25,6 +31,7 @@ Friend Class FormConfigura
     Private Sub ImpostaControlli()
         ImpostaCaselleTesto()
         TabPage4.BackColor = My.Settings.ColoreSfondo
+        CheckBoxMaiuscoloMinuscolo.ForeColor = ColoreContrasto(My.Settings.ColoreSfondo)
 
         CheckBoxMaiuscoloMinuscolo.Checked = My.Settings.Maiuscolo
         CheckBoxSuoniAttivi.Checked = My.Settings.SuoniRinforzo
@@ -188,7 +195,8 @@ Friend Class FormConfigura
         Try
             HScrollBarSuoni.Value = My.Settings.SuoniRinforzoNumero
         Catch ex As Exception
-            HScrollBarSuoni.Value = 1
+            ' Minimum is in range even when the folder holds no pair and Maximum is 0.
+            HScrollBarSuoni.Value = HScrollBarSuoni.Minimum
         End Try
 
 
@@ -211,8 +219,10 @@ Friend Class FormConfigura
         If System.IO.File.Exists(NomeFileSi) And System.IO.File.Exists(NomeFileNo) Then
             'impostiamo le immagini al valore attuale
             ImmagineSi = New System.Drawing.Bitmap(NomeFileSi)
+            ImgSi.Image.Dispose()
             ImgSi.Image = ImmagineSi
             ImmagineNo = New System.Drawing.Bitmap(NomeFileNo)
+            ImgNo.Image.Dispose()
             ImgNo.Image = ImmagineNo
             ' The choice is stored only when both images exist; otherwise the previous images and
             ' setting stay.

@@ -69,6 +69,12 @@ Friend Class FormEsercizio
         Me.Close()
     End Sub
 
+    Private Sub Form_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' Releases the reinforcement pictures and the files they hold open.
+        ImgSi.Image.Dispose()
+        ImgNo.Image.Dispose()
+    End Sub
+
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ImpostaForm(Me)
         Randomize()

@@ -92,6 +92,12 @@ Friend Class FormMesi3
         Me.Close()
     End Sub
 
+    Private Sub Form_FormClosed(ByVal sender As Object, ByVal e As FormClosedEventArgs) Handles MyBase.FormClosed
+        ' Releases the reinforcement pictures and the files they hold open.
+        ImgSi.Image.Dispose()
+        ImgNo.Image.Dispose()
+    End Sub
+
     Private Sub Form_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ModuloBase.ImpostaForm(Me)
 

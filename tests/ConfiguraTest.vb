@@ -69,6 +69,18 @@ Public Class ConfiguraTest
     End Sub
 
     <Fact>
+    Public Sub SenzaCoppieDiSuoniLaConfigurazioneSiApre()
+        Dim Cartella As String = NomeCartellaSuoni.TrimEnd(IO.Path.DirectorySeparatorChar)
+        IO.Directory.Move(Cartella, Cartella & ".via")
+        Try
+            Dim Modulo As FormConfigura = Apri(Moduli.FormConfigura)
+            Assert.Equal({1, 1}, {Modulo.HScrollBarSuoni.Minimum, Modulo.HScrollBarSuoni.Value})
+        Finally
+            IO.Directory.Move(Cartella & ".via", Cartella)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub SuoniENessunFeedbackMostranoENascondonoIControlli()
         Impostazioni.SuoniRinforzo = False
         Dim Modulo As FormConfigura = Apri(Moduli.FormConfigura)
