@@ -100,18 +100,14 @@ Friend Class FormConfigura
         Dim NomeFileNo As String
         NomeFileSi = NomeCartellaPredefinitaImmaginiRinforzo & "si" & My.Settings.ImmagineRinforzo.ToString & ".gif"
         NomeFileNo = NomeCartellaPredefinitaImmaginiRinforzo & "no" & My.Settings.ImmagineRinforzo.ToString & ".gif"
-        Dim ImmagineSi As System.Drawing.Bitmap
-        Dim ImmagineNo As System.Drawing.Bitmap
 
 
         ' Both files of the pair must exist. Otherwise the setting drops to 0, which stands for
         ' the two images built into ImageList1 (index 0 positive, 1 negative).
         If System.IO.File.Exists(NomeFileSi) And System.IO.File.Exists(NomeFileNo) Then
             'impostiamo le immagini al valore attuale
-            ImmagineSi = New System.Drawing.Bitmap(NomeFileSi)
-            ImgSi.Image = ImmagineSi
-            ImmagineNo = New System.Drawing.Bitmap(NomeFileNo)
-            ImgNo.Image = ImmagineNo
+            ImgSi.Image = New System.Drawing.Bitmap(NomeFileSi)
+            ImgNo.Image = New System.Drawing.Bitmap(NomeFileNo)
         Else
             ' passiamo alle immagini di default
             My.Settings.ImmagineRinforzo = 0
@@ -226,7 +222,7 @@ Friend Class FormConfigura
             ImgNo.Image = ImmagineNo
             ' The choice is stored only when both images exist; otherwise the previous images and
             ' setting stay.
-            My.Settings.ImmagineRinforzo = CType(HScrollBarImmaginiRinforzo.Value, Integer)
+            My.Settings.ImmagineRinforzo = HScrollBarImmaginiRinforzo.Value
 
         End If
     End Sub
@@ -323,7 +319,7 @@ Friend Class FormConfigura
     End Sub
 
     Private Sub HScrollBarScansione_Scroll(sender As System.Object, e As System.Windows.Forms.ScrollEventArgs) Handles HScrollBarScansione.Scroll
-        My.Settings.VelocitaScansione = CType(HScrollBarScansione.Value, Integer)
+        My.Settings.VelocitaScansione = HScrollBarScansione.Value
         LabelScansione.Text = "Tempo scansione " & (My.Settings.VelocitaScansione * 250).ToString() & " ms"
     End Sub
 
@@ -336,7 +332,7 @@ Friend Class FormConfigura
 
         If System.IO.File.Exists(NomeFileSi) And System.IO.File.Exists(NomeFileNo) Then
             ' The number is stored only when both sound files exist.
-            My.Settings.SuoniRinforzoNumero = CType(HScrollBarSuoni.Value, Integer)
+            My.Settings.SuoniRinforzoNumero = HScrollBarSuoni.Value
         End If
     End Sub
 

@@ -2,7 +2,7 @@ Imports LibreriaGestioneBase
 
 Friend Class FormMenu
     Sub mnuAbout_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuAbout.Click
-        InformazioniMie(Color.AntiqueWhite, "Giorni e mesi", "versione 1." & "6", False)
+        InformazioniMie(Color.AntiqueWhite, "Giorni e mesi", "versione 1.6", False)
 
     End Sub
 

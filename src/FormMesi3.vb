@@ -143,10 +143,8 @@ Friend Class FormMesi3
         ' Both pictures must exist. If either is missing, the setting goes back to 0 and the two
         ' built-in images are used. For example, ImmagineRinforzo 3 looks for si3.gif and no3.gif.
         If System.IO.File.Exists(nomefileSi) And System.IO.File.Exists(nomefileNo) Then
-            Dim NuovaImmagineSi As New Bitmap(nomefileSi)
-            ImgSi.Image = NuovaImmagineSi
-            Dim NuovaImmagineNo As New Bitmap(nomefileNo)
-            ImgNo.Image = NuovaImmagineNo
+            ImgSi.Image = New Bitmap(nomefileSi)
+            ImgNo.Image = New Bitmap(nomefileNo)
         Else
             My.Settings.ImmagineRinforzo = 0
             ImgSi.Image = ImageList1.Images(0)
