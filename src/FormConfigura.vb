@@ -19,9 +19,6 @@ Friend Class FormConfigura
 
     Private Sub FormConfigura_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
         ImpostaControlli()
-        ' The checkbox sits on TabPage4, whose background is ColoreSfondo, so its text colour is
-        ' derived from that background to stay readable.
-        CheckBoxMaiuscoloMinuscolo.ForeColor = ColoreContrasto(My.Settings.ColoreSfondo)
     End Sub
 
     ''' <summary>
@@ -31,6 +28,8 @@ Friend Class FormConfigura
     Private Sub ImpostaControlli()
         ImpostaCaselleTesto()
         TabPage4.BackColor = My.Settings.ColoreSfondo
+        ' The checkbox sits on TabPage4, whose background is ColoreSfondo, so its text colour is
+        ' derived from that background to stay readable.
         CheckBoxMaiuscoloMinuscolo.ForeColor = ColoreContrasto(My.Settings.ColoreSfondo)
 
         CheckBoxMaiuscoloMinuscolo.Checked = My.Settings.Maiuscolo
