@@ -21,13 +21,13 @@ Friend Class FormMesi3
     ''' Position in NumeroPerClic of the label the next click must place.
     ''' </summary>
     Private EtichettaDaInserire As Integer = 0
-    Private SillabeDisordinate(11) As String
-    Private SillabeOrdinate(11) As String
+    Private MesiDisordinati(11) As String
+    Private MesiOrdinati(11) As String
     Private NomeMesiTMP(11) As String
     ''' <summary>
     ''' Slot holding the month placed at the start, from 1 to 11.
     ''' </summary>
-    Private NumeroCaso2 As Integer = 0
+    Private PostoFisso As Integer = 0
     ''' <summary>
     ''' Indices of the moving labels from the top of the pile downwards, filled by Mescola.
     ''' </summary>
@@ -186,11 +186,11 @@ Friend Class FormMesi3
 
         ' The pre-placed slot is drawn from 1 to 11, so slot 0 is never the one filled at the
         ' start.
-        NumeroCaso2 = Int(Rnd() * 11) + 1
+        PostoFisso = Int(Rnd() * 11) + 1
         RiempiEtichette()
         ' If the label on top of the pile is the pre-placed month, it is already hidden, so the
         ' one below it becomes the first to place.
-        If NumeroPerClic(EtichettaDaInserire) = NumeroCaso2 Then EtichettaDaInserire += 1
+        If NumeroPerClic(EtichettaDaInserire) = PostoFisso Then EtichettaDaInserire += 1
 
         NumeroPassaggio = 0
     End Sub
@@ -221,9 +221,9 @@ Friend Class FormMesi3
         Next
         ' The pre-placed slot shows its month from the start. Its moving label is hidden so it
         ' cannot be dragged or picked again.
-        EtichetteFerme(NumeroCaso2).Text = EtichetteMobili(NumeroCaso2).Text
-        EtichetteFerme(NumeroCaso2).Visible = True
-        EtichetteMobili(NumeroCaso2).Visible = False
+        EtichetteFerme(PostoFisso).Text = EtichetteMobili(PostoFisso).Text
+        EtichetteFerme(PostoFisso).Visible = True
+        EtichetteMobili(PostoFisso).Visible = False
     End Sub
 
     Private Sub Mescola()
@@ -251,8 +251,8 @@ Friend Class FormMesi3
             ' This puts the right edge of the pile at the middle of the form, e.g. 1440 / 2 - 114
             ' = 606.
             CoordinataX = Me.Width / 2 - EtichetteMobili(0).Width
-            SillabeDisordinate(i) = EtichetteMobili(QualeVado).Text
-            SillabeOrdinate(QualeVado) = EtichetteMobili(QualeVado).Text
+            MesiDisordinati(i) = EtichetteMobili(QualeVado).Text
+            MesiOrdinati(QualeVado) = EtichetteMobili(QualeVado).Text
             EtichetteMobili(QualeVado).BringToFront()
         Next
     End Sub
@@ -305,7 +305,7 @@ Friend Class FormMesi3
             If Not Me.BottoneAvanti.Visible Then
                 Me.EtichettaDaInserire = Me.EtichettaDaInserire + 1
                 ' Skips the pre-placed month, whose moving label is already hidden.
-                If Me.NumeroPerClic(Me.EtichettaDaInserire) = Me.NumeroCaso2 Then
+                If Me.NumeroPerClic(Me.EtichettaDaInserire) = Me.PostoFisso Then
                     Me.EtichettaDaInserire = Me.EtichettaDaInserire + 1
                 End If
             End If

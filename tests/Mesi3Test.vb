@@ -30,7 +30,7 @@ Public Class Mesi3Test
             For Posto As Integer = 0 To 11
                 Assert.Equal(Mesi((Posto + Spostamento) Mod 12), Ferme(Posto).Tag)
             Next
-            Dim Fisso As Integer = Campo(Modulo, "NumeroCaso2")
+            Dim Fisso As Integer = Campo(Modulo, "PostoFisso")
             Assert.InRange(Fisso, 1, 11)
             Assert.Equal(Ferme(Fisso).Tag, Ferme(Fisso).Text)
             Assert.False(Mobili(Fisso).Visible)
